@@ -103,6 +103,8 @@ Public Class frmLigandLibrary
         Dim strTemp8 As String
 
         'Clear output
+        txtBinderEntire.Text = ""
+        txtQuataliaEntire.Text = ""
         txtBinders.Text = ""
         txtBinders2.Text = ""
         txtBindersSep.Text = ""

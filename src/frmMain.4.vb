@@ -29,6 +29,7 @@ Partial Public Class frmMain
         txtTrendsRevRY.Text = ""
         txtTrendsPair.Text = ""
         txtTrendsPairRY.Text = ""
+        txtSumZScore.Text = ""
 
         optHigh.Checked = True
         optLoop.Checked = True
@@ -133,13 +134,13 @@ Partial Public Class frmMain
     Private Sub butManual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butManual.Click
         Dim lngsize3endtemp, lngsize5endtemp As Long
 
-        If blnRandomLoop = False Then 'if have to calculate stem length mathmatically 
+        If blnRandomLoop = True Then 'if have to calculate stem length mathmatically 
             If IsNumeric(txtloop3endsize.Text) And IsNumeric(txtLoop5endsize.Text) Then
                 lngsize3endtemp = CLng(txtloop3endsize.Text)
                 lngsize5endtemp = CLng(txtLoop5endsize.Text)
                 lngSequenceLength = lngsize3endtemp + lngsize5endtemp
             End If
-        ElseIf blnRandomLoop = True Then
+        ElseIf blnRandomLoop = False Then
             If IsNumeric(txthairpinsize.Text) Then
                 lngSequenceLength = CLng(txthairpinsize.Text)
             End If
@@ -175,7 +176,7 @@ Partial Public Class frmMain
                     lngLastNewStored = lngNumberOfSequences - 1
                 Else
                     lngFirstNewStored = lngSelectedSequences
-                    lngLastNewStored = lngNumberOfSequences
+                    lngLastNewStored = lngNumberOfSequences - 1
                 End If
 
                 ' With an empty library and 3 requested, this covers slots 0 to 0+2, which is
@@ -219,6 +220,279 @@ Partial Public Class frmMain
         ' The inputs are reset after every attempt, whether it worked or failed.
         txtManual.Text = "SEPARATE BY NO SPACE"
         txtmannumber.Text = "0"
+    End Sub
+
+    Private Sub butOpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butOpenFile.Click, LoadFilesToolStripMenuItem1.Click
+        'Pulls the variable region of every clone out of the sequencing files
+        Dim lngx, lngStart, lngSize5end, lngSize3end As Long
+        Dim strFile, strHairpin, strStem3end, strWarnings As String
+
+        'Initialize open file dialog filters
+        dlgFiles.InitialDirectory = "C:\"
+        dlgFiles.Filter = "Text Files|*.txt"
+        dlgFiles.FileName = ""
+
+        'Several files can be selected
+        dlgFiles.Multiselect = True
+
+        'Open dialog and check if files were selected.
+        If dlgFiles.ShowDialog() = Windows.Forms.DialogResult.OK Then
+
+            'All text of the files, lines joined, as RNA
+            strMasterSequences = ""
+            For Each strFile In dlgFiles.FileNames
+                FileReader = New IO.StreamReader(strFile)
+                strMasterSequences = strMasterSequences & FileReader.ReadToEnd()
+                FileReader.Close()
+            Next strFile
+            strMasterSequences = UCase(strMasterSequences).Replace(vbCr, "").Replace(vbLf, "").Replace("T", "U")
+
+            'The 5' stem, the 5' variable bases, the hairpin, the 3' variable bases and the 3' stem
+            '(typed 3' to 5') follow each other; a hairpin library has its variable bases alone
+            If blnRandomLoop = True Then
+                lngSize5end = Val(txtLoop5endsize.Text)
+                lngSize3end = Val(txtloop3endsize.Text)
+                strHairpin = txtHairpin.Text
+            Else
+                lngSize5end = Val(txthairpinsize.Text)
+                lngSize3end = 0
+                strHairpin = ""
+            End If
+            strStem3end = StrReverse(txtStem3end.Text)
+
+            'A file starts the library afresh
+            For lngx = 0 To lngSelectedSequences
+                strsequences(lngx) = ""
+            Next lngx
+            lngSelectedSequences = 0
+            lngSequenceLength = lngSize5end + lngSize3end
+            strWarnings = ""
+
+            'Each 5' stem starts one sequence
+            lngStart = InStr(strMasterSequences, txtStem5end.Text)
+            While lngStart > 0
+                lngStart = lngStart + Len(txtStem5end.Text)
+                strsequences(lngSelectedSequences) = Mid(strMasterSequences, lngStart, lngSize5end) & _
+                 Mid(strMasterSequences, lngStart + lngSize5end + Len(strHairpin), lngSize3end)
+
+                'Sequences whose conserved regions or bases are not as expected are named in a warning
+                If Mid(strMasterSequences, lngStart + lngSize5end, Len(strHairpin)) <> strHairpin Or _
+                 Mid(strMasterSequences, lngStart + lngSequenceLength + Len(strHairpin), Len(strStem3end)) <> strStem3end Or _
+                 Not strsequences(lngSelectedSequences) Like Replace(Space(lngSequenceLength), " ", "[AUCG]") Then
+                    strWarnings = strWarnings & " " & (lngSelectedSequences + 1)
+                End If
+                lngSelectedSequences = lngSelectedSequences + 1
+                lngStart = InStr(CInt(lngStart), strMasterSequences, txtStem5end.Text)
+            End While
+
+            If strWarnings <> "" Then
+                MsgBox("Please check these sequences, which yielded warnings:" & strWarnings)
+            End If
+            txtFileName.Text = (lngSelectedSequences) & " Sequences were loaded."
+        End If
+    End Sub
+
+    'Find Trends keeps, for each kind of trend (one to four bases, by separation, with R/Y, forward
+    'or reverse, forward or reverse with R/Y, pairing, pairing with R/Y), the listed trends with
+    'their Z-Scores, strongest first, and every trend examined
+    Private strListed(9) As List(Of String)
+    Private dblListed(9) As List(Of Double)
+    Private strExamined(9) As System.Text.StringBuilder
+    Private blnInSum(9) As Boolean
+    Private dblSumZScore() As Double
+
+    Private Sub butFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butFind.Click, FindTrendsToolStripMenuItem1.Click
+        'Finds the trends of the selected sequences and lists those with significant Z-Scores
+        Dim txtKind() As TextBox = {txtTrends1, TxtTrends2, txtTrends3, txtTrends4, txtTrendsSep, txtTrendsRY, txtTrendsRev, txtTrendsRevRY, txtTrendsPair, txtTrendsPairRY}
+        Dim chkKind() As CheckBox = {chkOneBase, chkTwoBase, chkThreeBase, chkFourBase, chkSep, chksepRY, chkseprev, chksepRYRev, chkpair, chkpairRY}
+        Dim strHeading() As String = {"One Base Trends", "Two Base Trends", "Three Base Trends", "Four Base Trends", "By Separation", _
+         "By Separation with R/Y Consideration", "By Separation, Forward or Reverse", " By Separation, Forward or Reverse, With R/Y Consideration", _
+         "Pairing Trends", "Pairing Trends, With R/Y Consideration"}
+        Dim lngx, lngSeq, lngPosition, lngSeparation, lngPurines As Long
+        Dim lstAll As New List(Of Long)
+        Dim strWindows(,) As String
+
+        'Clear output
+        For lngx = 0 To 9
+            txtKind(lngx).Text = ""
+            strListed(lngx) = New List(Of String)
+            dblListed(lngx) = New List(Of Double)
+            strExamined(lngx) = New System.Text.StringBuilder
+            blnInSum(lngx) = chkKind(lngx).Checked
+        Next lngx
+        txtTrendsPurine.Text = ""
+        txtSumZScore.Text = ""
+        strZScoreAll = ""
+        ProgBarRNA.Value = 0
+
+        If lngSelectedSequences > 0 Then
+            lngLibrarySize = 4 ^ lngSequenceLength
+            ReDim dblSumZScore(lngSelectedSequences - 1)
+            For lngSeq = 0 To lngSelectedSequences - 1
+                lstAll.Add(lngSeq)
+            Next lngSeq
+
+            'one to four bases at fixed positions
+            AddPositionTrends(StrDup(CInt(lngSequenceLength), "N"), 1, 0, lstAll)
+            ProgBarRNA.Value = 25
+
+            'two bases by separation: each base with the base lngSeparation positions on
+            For lngSeparation = 1 To lngSequenceLength - 1
+                ReDim strWindows(lngSelectedSequences - 1, lngSequenceLength - lngSeparation - 1)
+                For lngSeq = 0 To lngSelectedSequences - 1
+                    For lngPosition = 1 To lngSequenceLength - lngSeparation
+                        strWindows(lngSeq, lngPosition - 1) = Mid(strsequences(lngSeq), lngPosition, 1) & Mid(strsequences(lngSeq), lngPosition + lngSeparation, 1)
+                    Next lngPosition
+                Next lngSeq
+                AddTwoBaseTrends(strWindows, StrDup(CInt(lngSeparation - 1), "N"), False)
+            Next lngSeparation
+            ProgBarRNA.Value = 50
+
+            'pairing: each base with the base facing it across the loop
+            ReDim strWindows(lngSelectedSequences - 1, lngSequenceLength \ 2 - 1)
+            For lngSeq = 0 To lngSelectedSequences - 1
+                For lngPosition = 1 To lngSequenceLength \ 2
+                    strWindows(lngSeq, lngPosition - 1) = Mid(strsequences(lngSeq), lngPosition, 1) & Mid(strsequences(lngSeq), lngSequenceLength + 1 - lngPosition, 1)
+                Next lngPosition
+            Next lngSeq
+            AddTwoBaseTrends(strWindows, "", True)
+            ProgBarRNA.Value = 75
+
+            'purine occurance at each position
+            For lngPosition = 1 To lngSequenceLength
+                lngPurines = 0
+                For lngSeq = 0 To lngSelectedSequences - 1
+                    If Mid(strsequences(lngSeq), lngPosition, 1) Like "[AG]" Then lngPurines = lngPurines + 1
+                Next lngSeq
+                txtTrendsPurine.Text = txtTrendsPurine.Text & vbCrLf & "Position " & lngPosition & ": " & _
+                 Math.Round(100 * lngPurines / lngSelectedSequences) & "% Purine" & vbCrLf
+            Next lngPosition
+
+            'list the trends, and every Z-Score under its heading
+            For lngx = 0 To 9
+                For lngPosition = 0 To strListed(lngx).Count - 1
+                    txtKind(lngx).Text = txtKind(lngx).Text & vbCrLf & strListed(lngx)(lngPosition) _
+                     & "   Z-Score: " & Left(dblListed(lngx)(lngPosition), 4) & vbCrLf
+                Next lngPosition
+                strZScoreAll = strZScoreAll & vbCrLf & strHeading(lngx) & vbCrLf & strExamined(lngx).ToString()
+            Next lngx
+
+            'Sum Z-Score of each sequence, highest first
+            For Each lngSeq In lstAll.OrderByDescending(Function(lngIndex) dblSumZScore(lngIndex))
+                txtSumZScore.Text = txtSumZScore.Text & vbCrLf & strsequences(lngSeq) & "   Sum Z-Score: " & _
+                 Math.Round(dblSumZScore(lngSeq), 2) & vbCrLf
+            Next lngSeq
+        End If
+        ProgBarRNA.Value = 100
+        ProgBarRNA.Value = 0
+    End Sub
+
+    ''' <summary>
+    ''' Adds the trends that put one more base into strTrend, which holds lngBases bases and N
+    ''' elsewhere, at or after lngPosition; lstShown holds the sequences that show strTrend. Each
+    ''' trend with fewer than four bases is then extended in turn.
+    ''' </summary>
+    Private Sub AddPositionTrends(ByVal strTrend As String, ByVal lngPosition As Long, ByVal lngBases As Long, ByVal lstShown As List(Of Long))
+        Dim lngx As Long
+        Dim strNewTrend As String
+        Dim lstNewShown As List(Of Long)
+
+        For lngx = lngPosition To lngSequenceLength
+            For Each strBase As String In {"A", "U", "C", "G"}
+                strNewTrend = Left(strTrend, lngx - 1) & strBase & Mid(strTrend, lngx + 1, lngSequenceLength)
+                lstNewShown = New List(Of Long)
+                For Each lngSeq As Long In lstShown
+                    If Mid(strsequences(lngSeq), lngx, 1) = strBase Then lstNewShown.Add(lngSeq)
+                Next lngSeq
+                AddTrend(lngBases, strNewTrend, lstNewShown.Count, lstNewShown, 1, 0.25 ^ (lngBases + 1))
+                If lngBases < 3 Then AddPositionTrends(strNewTrend, lngx + 1, lngBases + 1, lstNewShown)
+            Next strBase
+        Next lngx
+    End Sub
+
+    ''' <summary>
+    ''' Adds the two base trends of strWindows, which holds for each sequence the pairs of bases
+    ''' compared: by separation, strGap being the N's between the two bases, or pairing.
+    ''' </summary>
+    Private Sub AddTwoBaseTrends(ByVal strWindows(,) As String, ByVal strGap As String, ByVal blnPairing As Boolean)
+        Dim strSymbol() As String = {"A", "U", "C", "G", "R", "Y"}
+        Dim strFit() As String = {"A", "U", "C", "G", "[AG]", "[CU]"}
+        Dim lngFirst, lngSecond, lngRY As Long
+        Dim strTrend As String
+
+        For lngFirst = 0 To 5
+            For lngSecond = 0 To 5
+                'R/Y trends have R or Y at one end at least
+                lngRY = IIf(lngFirst > 3 Or lngSecond > 3, 1, 0)
+                If blnPairing = False Then
+                    CountTwoBaseTrend(4 + lngRY, strSymbol(lngFirst) & strGap & strSymbol(lngSecond), strWindows, _
+                     strFit(lngFirst) & strFit(lngSecond), strFit(lngFirst) & strFit(lngSecond))
+                End If
+
+                'forward or reverse, each pair once
+                If lngSecond >= lngFirst Then
+                    strTrend = strSymbol(lngFirst) & strGap & strSymbol(lngSecond)
+                    If lngSecond > lngFirst Then strTrend = strTrend & " or " & strSymbol(lngSecond) & strGap & strSymbol(lngFirst)
+                    If blnPairing = True Then strTrend = strTrend & " Pairs"
+                    CountTwoBaseTrend(IIf(blnPairing, 8, 6) + lngRY, strTrend, strWindows, _
+                     strFit(lngFirst) & strFit(lngSecond), strFit(lngSecond) & strFit(lngFirst))
+                End If
+            Next lngSecond
+        Next lngFirst
+    End Sub
+
+    ''' <summary>
+    ''' Counts the pairs of bases in strWindows that fit strFit or strFit2 (Like patterns) and adds
+    ''' the trend; its chance is the share of the 16 pairs of bases that fit.
+    ''' </summary>
+    Private Sub CountTwoBaseTrend(ByVal lngKind As Long, ByVal strTrend As String, ByVal strWindows(,) As String, ByVal strFit As String, ByVal strFit2 As String)
+        Dim lngSeq, lngx, lngCount, lngFits As Long
+        Dim lstShown As New List(Of Long)
+
+        For lngSeq = 0 To strWindows.GetUpperBound(0)
+            For lngx = 0 To strWindows.GetUpperBound(1)
+                If strWindows(lngSeq, lngx) Like strFit Or strWindows(lngSeq, lngx) Like strFit2 Then
+                    lngCount = lngCount + 1
+                    If lstShown.Count = 0 OrElse lstShown(lstShown.Count - 1) <> lngSeq Then lstShown.Add(lngSeq)
+                End If
+            Next lngx
+        Next lngSeq
+        For Each strFirst As String In {"A", "U", "C", "G"}
+            For Each strSecond As String In {"A", "U", "C", "G"}
+                If strFirst & strSecond Like strFit Or strFirst & strSecond Like strFit2 Then lngFits = lngFits + 1
+            Next strSecond
+        Next strFirst
+        AddTrend(lngKind, strTrend, lngCount, lstShown, strWindows.GetUpperBound(1) + 1, lngFits / 16)
+    End Sub
+
+    ''' <summary>
+    ''' Compares one trend, shown lngCount times in lngChances chances per selected sequence, with
+    ''' the whole random library, where it shows with the chance dblChance. A significant trend is
+    ''' listed and its Z-Score added to the Sum Z-Score of the sequences in lstShown.
+    ''' </summary>
+    Private Sub AddTrend(ByVal lngKind As Long, ByVal strTrend As String, ByVal lngCount As Long, ByVal lstShown As List(Of Long), ByVal lngChances As Long, ByVal dblChance As Double)
+        Dim dblSelected, dblLibrary, dblPooled, dblZScore As Double
+        Dim lngRank As Integer
+
+        dblSelected = lngSelectedSequences * lngChances
+        dblLibrary = lngLibrarySize * lngChances
+        dblPooled = (lngCount + dblChance * dblLibrary) / (dblSelected + dblLibrary)
+        dblZScore = (lngCount / dblSelected - dblChance) / Math.Sqrt(dblPooled * (1 - dblPooled) * (1 / dblSelected + 1 / dblLibrary))
+        strExamined(lngKind).Append(strTrend & "   Z-Score: " & dblZScore & vbCrLf)
+
+        If (optHigh.Checked And dblZScore > 1.95) Or (optLow.Checked And dblZScore < -1.95) Then
+            lngRank = 0
+            While lngRank < dblListed(lngKind).Count AndAlso Math.Abs(dblListed(lngKind)(lngRank)) >= Math.Abs(dblZScore)
+                lngRank = lngRank + 1
+            End While
+            strListed(lngKind).Insert(lngRank, strTrend)
+            dblListed(lngKind).Insert(lngRank, dblZScore)
+            If blnInSum(lngKind) = True Then
+                For Each lngSeq As Long In lstShown
+                    dblSumZScore(lngSeq) = dblSumZScore(lngSeq) + dblZScore
+                Next lngSeq
+            End If
+        End If
     End Sub
 
 #End Region

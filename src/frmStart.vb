@@ -17,6 +17,10 @@ Public Class frmStart
         frmHelp.Show()
     End Sub
 
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        End
+    End Sub
+
     Private Sub frmStart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim executingAssembly = System.Reflection.Assembly.GetExecutingAssembly()
         Dim nameAssembly = executingAssembly.GetName()
