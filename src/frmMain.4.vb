@@ -311,6 +311,7 @@ Partial Public Class frmMain
         Dim lngx, lngSeq, lngPosition, lngSeparation, lngPurines As Long
         Dim lstAll As New List(Of Long)
         Dim strWindows(,) As String
+        Dim strList As String
 
         'Clear output
         For lngx = 0 To 9
@@ -359,29 +360,32 @@ Partial Public Class frmMain
             ProgBarRNA.Value = 75
 
             'purine occurance at each position
+            strList = ""
             For lngPosition = 1 To lngSequenceLength
                 lngPurines = 0
                 For lngSeq = 0 To lngSelectedSequences - 1
                     If Mid(strsequences(lngSeq), lngPosition, 1) Like "[AG]" Then lngPurines = lngPurines + 1
                 Next lngSeq
-                txtTrendsPurine.Text = txtTrendsPurine.Text & vbCrLf & "Position " & lngPosition & ": " & _
-                 Math.Round(100 * lngPurines / lngSelectedSequences) & "% Purine" & vbCrLf
+                strList = strList & vbCrLf & "Position " & lngPosition & ": " & Math.Round(100 * lngPurines / lngSelectedSequences) & "% Purine" & vbCrLf
             Next lngPosition
+            txtTrendsPurine.Text = strList
 
             'list the trends, and every Z-Score under its heading
             For lngx = 0 To 9
+                strList = ""
                 For lngPosition = 0 To strListed(lngx).Count - 1
-                    txtKind(lngx).Text = txtKind(lngx).Text & vbCrLf & strListed(lngx)(lngPosition) _
-                     & "   Z-Score: " & Left(dblListed(lngx)(lngPosition), 4) & vbCrLf
+                    strList = strList & vbCrLf & strListed(lngx)(lngPosition) & "   Z-Score: " & Left(dblListed(lngx)(lngPosition), 4) & vbCrLf
                 Next lngPosition
+                txtKind(lngx).Text = strList
                 strZScoreAll = strZScoreAll & vbCrLf & strHeading(lngx) & vbCrLf & strExamined(lngx).ToString()
             Next lngx
 
             'Sum Z-Score of each sequence, highest first
+            strList = ""
             For Each lngSeq In lstAll.OrderByDescending(Function(lngIndex) dblSumZScore(lngIndex))
-                txtSumZScore.Text = txtSumZScore.Text & vbCrLf & strsequences(lngSeq) & "   Sum Z-Score: " & _
-                 Math.Round(dblSumZScore(lngSeq), 2) & vbCrLf
+                strList = strList & vbCrLf & strsequences(lngSeq) & "   Sum Z-Score: " & Math.Round(dblSumZScore(lngSeq), 2) & vbCrLf
             Next lngSeq
+            txtSumZScore.Text = strList
         End If
         ProgBarRNA.Value = 100
         ProgBarRNA.Value = 0

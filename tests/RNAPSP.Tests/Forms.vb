@@ -44,6 +44,15 @@ Module Forms
         Return path
     End Function
 
+    Public Sub AssertInOrder(ByVal text As String, ByVal sections() As String)
+        Dim at = -1
+        For Each section In sections
+            Dim found = text.IndexOf(section, at + 1, StringComparison.Ordinal)
+            Assert.True(found > at, section)
+            at = found
+        Next
+    End Sub
+
     Public Function ClickAnswering(ByVal button As Action, ByVal ParamArray answers() As String) As List(Of String)
         Dim messages As New List(Of String)
         Dim pending As New Queue(Of String)(If(answers, {Nothing}))

@@ -76,12 +76,7 @@ Public Class LigandLibraryTests
                                 "Structures Containing (weighted):", "Single Position" & vbCrLf & screen.txtBinders.Text,
                                 "Single Position (weighted):" & vbCrLf & screen.txtQuatalia.Text, "Two Positions:" & vbCrLf & screen.txtBinders2.Text,
                                 "Two Positions (weighted):" & vbCrLf & screen.txtQuatalia2.Text}
-                Dim at = -1
-                For Each section In sections
-                    Dim found = text.IndexOf(section, at + 1, StringComparison.Ordinal)
-                    Assert.True(found > at, section)
-                    at = found
-                Next
+                AssertInOrder(text, sections)
             End Sub)
     End Sub
 

@@ -99,17 +99,21 @@ Public Class MainTests
             End Sub)
     End Sub
 
-    ' A 2 x 3 loop: every sequence has A first, GC second and third, and U last (paired with A).
-    Private Const Library As String = "AGCAUAGCGUAGCUUAGCCU"
+    ''' <summary>Enters copies of four sequences of a 2 x 3 loop, which all have A first, GC second
+    ''' and third, and U last (paired with A).</summary>
+    Private Shared Function OpenLoopLibrary(ByVal copies As Integer) As Global.RNAPSP.frmMain
+        Dim main = OpenMain()
+        main.txtLoop5endsize.Text = "2"
+        main.txtloop3endsize.Text = "3"
+        Enter(main, String.Concat(Enumerable.Repeat("AGCAUAGCGUAGCUUAGCCU", copies)), 4 * copies)
+        Return main
+    End Function
 
     <Fact>
     Public Sub FindTrendsListsTheOverRepresentedTrendsWithTheirZScores()
         RunOnUiThread(
             Sub()
-                Dim main = OpenMain()
-                main.txtLoop5endsize.Text = "2"
-                main.txtloop3endsize.Text = "3"
-                Enter(main, Library & Library & Library & Library, 16)
+                Dim main = OpenLoopLibrary(4)
                 main.butFind.PerformClick()
 
                 ' 16 sequences of 5 bases, from a library of 4 ^ 5 = 1024.
@@ -133,10 +137,7 @@ Public Class MainTests
     Public Sub SumZScoreCountsTheCheckedKindsOnly()
         RunOnUiThread(
             Sub()
-                Dim main = OpenMain()
-                main.txtLoop5endsize.Text = "2"
-                main.txtloop3endsize.Text = "3"
-                Enter(main, Library, 4)
+                Dim main = OpenLoopLibrary(1)
                 For Each kind As CheckBox In main.grpSumZ.Controls
                     kind.Checked = kind Is main.chkOneBase
                 Next
@@ -165,10 +166,7 @@ Public Class MainTests
     Public Sub SaveWritesTheSequencesEachSectionInOrderAndEveryZScore()
         RunOnUiThread(
             Sub()
-                Dim main = OpenMain()
-                main.txtLoop5endsize.Text = "2"
-                main.txtloop3endsize.Text = "3"
-                Enter(main, Library, 4)
+                Dim main = OpenLoopLibrary(1)
                 main.butFind.PerformClick()
                 Dim saved = TempFile(Nothing)
                 ClickAnswering(AddressOf main.butSaveFile.PerformClick, saved)
@@ -179,12 +177,7 @@ Public Class MainTests
                                 "By Separation with R/Y Consideration", "By Separation, Forward or Reverse" & vbCrLf & main.txtTrendsRev.Text,
                                 "Pairing Trends" & vbCrLf & main.txtTrendsPair.Text, "Pairing Trends, With R/Y Consideration",
                                 main.txtSumZScore.Text, "One Base Trends" & vbCrLf & "ANNNN   Z-Score: ", "NNNAN   Z-Score: 0" & vbCrLf}
-                Dim at = 0
-                For Each section In sections
-                    Dim found = text.IndexOf(section, at, StringComparison.Ordinal)
-                    Assert.True(found > at, section)
-                    at = found
-                Next
+                AssertInOrder(text, sections)
             End Sub)
     End Sub
 
@@ -200,11 +193,13 @@ Public Class MainTests
                 main.ClearToolStripMenuItem.PerformClick()
                 Assert.Equal("0 sequences are loaded", main.txtFileName.Text.ToLower())
                 Assert.Equal({"SEPARATE BY NO SPACE", "0"}, {main.txtManual.Text, main.txtmannumber.Text})
-                Assert.Equal(" / ", Display(main))
-
-                main.butFind.PerformClick()
                 Dim boxes = {main.txtTrends1, main.TxtTrends2, main.txtTrends3, main.txtTrends4, main.txtTrendsSep, main.txtTrendsRY,
                              main.txtTrendsRev, main.txtTrendsRevRY, main.txtTrendsPair, main.txtTrendsPairRY, main.txtTrendsPurine, main.txtSumZScore}
+                Assert.All(boxes, Sub(box) Assert.Equal("", box.Text))
+                Assert.Equal(" / ", Display(main))
+
+                ' With no sequences, Find Trends finds nothing.
+                main.butFind.PerformClick()
                 Assert.All(boxes, Sub(box) Assert.Equal("", box.Text))
             End Sub)
     End Sub
