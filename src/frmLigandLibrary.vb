@@ -126,7 +126,7 @@ Public Class frmLigandLibrary
             'Get variables from prompts
             intNumOfBBs = CLng(txtNumPerLig.Text)
             intBBSetSize = CLng(txtLigBuildBlocks.Text)
-            intLibSize = CLng(txtLigLibSize.Text)
+            intLibSize = Math.Min(CLng(txtLigLibSize.Text), lngLigLibSize + 1)
             dblBinderThreshold = CDbl(txtBinder.Text)
 
             '***NEED TO MAKE PERCENT***'
@@ -154,8 +154,8 @@ Public Class frmLigandLibrary
             'Determine and find maximum intensity
             Dim dblLigIntMax As Double
             Dim dblLigIntRaw(intLibSize - 1) As Double
-            ' Rows are taken from strFileRead using the size typed in txtLigLibSize, not the
-            ' number of lines loaded, so the text box decides how many stored lines are analysed.
+            ' Rows are taken from strFileRead up to the size typed in txtLigLibSize, but never past
+            ' the lines loaded, so lines kept from an earlier, longer file are not analysed.
             For lngTemp3 = 0 To intLibSize - 1
                 strTemp = Trim(strFileRead(lngTemp3))
                 intLengthOfLine = Len(strFileRead(lngTemp3))
@@ -166,9 +166,9 @@ Public Class frmLigandLibrary
                 strLigandLibrary(lngTemp3) = Mid(strFileRead(lngTemp3), 1, intNumOfBBs _
                  * 3 - 1)
                 strTemp2 = Mid(strFileRead(lngTemp3), intNumOfBBs * 3, _
-                 intLengthOfLine - (intNumOfBBs * 3 - 1))
-                ' A line whose tail is not numeric keeps intensity 0. It counts as a non-binder
-                ' but still counts toward the library size and the average.
+                 Math.Max(0, intLengthOfLine - (intNumOfBBs * 3 - 1)))
+                ' A blank or short line, or one whose tail is not numeric, keeps intensity 0. It
+                ' counts as a non-binder but still counts toward the library size and the average.
                 If IsNumeric(strTemp2) Then
                     dblLigIntRaw(lngTemp3) = CDbl(strTemp2)
                 End If
@@ -481,7 +481,7 @@ Public Class frmLigandLibrary
                      - dblTrendFreq2(dblTemp, dblTemp2)) / (intLibSize - lngNumBinders)) _
                      / (dblSigBBArray2(z) * (1 - dblSigBBArray2(z)) * ((1 / _
                      arryBBsPerPosPerLib(dblTemp, dblTemp2)) + (1 / (intLibSize _
-                     - intBBsPerPosPerLib(dblTemp, dblTemp2)))) ^ 0.5)
+                     - arryBBsPerPosPerLib(dblTemp, dblTemp2)))) ^ 0.5)
 
                     'create arrays to rank trends
                     For lngTemp5 = 1 To CDbl(z)
@@ -612,9 +612,9 @@ Public Class frmLigandLibrary
             lngCounter = 0
 
             'arrays to rank weighted trends
-            Dim dblDoubleBBArray6(10000) As Double, intPosSigDoubleBBArray3(10000) As Double, _
-             intPosSigDoubleBBArray4(10000) As Double, intBBSigDoubleBBArray3(10000) As Double, _
-             intBBSigDoubleBBArray4(10000) As Double
+            Dim dblDoubleBBArray6(100000) As Double, intPosSigDoubleBBArray3(100000) As Double, _
+             intPosSigDoubleBBArray4(100000) As Double, intBBSigDoubleBBArray3(100000) As Double, _
+             intBBSigDoubleBBArray4(100000) As Double
 
             'arrays to rank trends
             Dim dblDoubleBBArray5(100000) As Double, intPosSigDoubleBBArray1(100000) As Double, _
@@ -632,8 +632,8 @@ Public Class frmLigandLibrary
                             Dim bSeenDouble As Boolean
                             bSeenDouble = False
                             ' lngCounter reaches C(intNumOfBBs,2)*intBBSetSize^2 candidates, which
-                            ' is 243 for 3 positions and 9 blocks. The weighted ranking arrays
-                            ' have 10001 slots; the others have 100001.
+                            ' is 243 for 3 positions and 9 blocks. The ranking arrays have
+                            ' 100001 slots.
                             lngCounter = lngCounter + 1
                             dblDoubleBBArray(lngCounter) = _
                              arryIntBBsPerPos_Lib_BB(lngTemp, lngTemp3, lngTemp2, _
@@ -907,9 +907,9 @@ Public Class frmLigandLibrary
         If Not (strmReaderS Is Nothing) Then
             strReader = New System.IO.StreamReader(strmReaderS)
             strContent = strReader.ReadToEnd()
+            strReader.Close()
             newDir = Application.StartupPath & "\" & "PCSPSourceCode.txt"
             My.Computer.FileSystem.WriteAllText(newDir, strContent, False)
-            strReader.Close()
         End If
     End Sub
 

@@ -62,7 +62,7 @@ Partial Public Class frmMain
         saveDlg.InitialDirectory = "C:\"     'The file dialog box will stat at C:\
         saveDlg.Filter = "Text Files|*.txt"     'Only files that have the extension .txt are offered
         saveDlg.FileName = "Trends"     'The file dialog box will have the default file name of "Trends"
-        saveDlg.ShowDialog()
+        If saveDlg.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub     'Nothing is written when the dialog is cancelled
         ' StreamWriter replaces any file already at this path.
         Dim Writer As New System.IO.StreamWriter(saveDlg.FileName)     'Stream for writing a text file 
         Dim strMessage As String

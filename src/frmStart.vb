@@ -30,11 +30,11 @@ Public Class frmStart
         If resource IsNot Nothing Then
             Dim sr = New StreamReader(resource)
             Dim resourceContent = sr.ReadToEnd()
+            sr.Close()
             Dim output As String
             output = Application.StartupPath + "\PCSPSourceCode.txt"
-            ' Append is True, so each start adds another copy to the file in the startup folder.
-            My.Computer.FileSystem.WriteAllText(output, resourceContent, True)
-            sr.Close()
+            ' Append is False, so each start replaces the copy in the startup folder.
+            My.Computer.FileSystem.WriteAllText(output, resourceContent, False)
         End If
     End Sub
 End Class

@@ -28,9 +28,6 @@ Module Forms
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
     End Sub
 
-    ''' <summary>Clicks the button, answering each dialog that opens with the next answer: a file
-    ''' path for a file dialog, or Nothing to close a message box. Returns the message boxes' texts.
-    ''' </summary>
     ''' <summary>Shows the start screen as the program does and opens a screen from it.</summary>
     Public Function OpenFromStart(Of TForm As Form)(ByVal button As Func(Of Global.RNAPSP.frmStart, Button)) As TForm
         Global.RNAPSP.My.Forms.frmStart.Show()
@@ -53,6 +50,10 @@ Module Forms
         Next
     End Sub
 
+    ''' <summary>Clicks the button, answering each dialog that opens with the next answer: a file
+    ''' path for a file dialog (Nothing cancels it), or Nothing to close a message box. Returns the
+    ''' message boxes' texts.
+    ''' </summary>
     Public Function ClickAnswering(ByVal button As Action, ByVal ParamArray answers() As String) As List(Of String)
         Dim messages As New List(Of String)
         Dim pending As New Queue(Of String)(If(answers, {Nothing}))
@@ -75,7 +76,7 @@ Module Forms
         If dialog.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" Then
             Dim fileName = controls.OfType(Of ComboBox).Single(Function(box) box.GetType() Is GetType(ComboBox) AndAlso box.DropDownStyle = ComboBoxStyle.DropDown)
             fileName.Text = path
-            controls.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+            controls.OfType(Of Button).First(Function(b) If(path Is Nothing, b.Text = "Cancel", b.Text = "Open" OrElse b.Text = "Save")).PerformClick()
         Else
             messages.Add(CStr(dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)))
             controls.OfType(Of Button).First().PerformClick()

@@ -56,6 +56,17 @@ Public Class LigandLibraryTests
                 Assert.Contains("xx-Bz-PP   Z-Score: ", screen.txtBinders2.Text)
                 Assert.DoesNotContain("SS-xx-PP", screen.txtBinders2.Text)
                 Assert.NotEqual("", screen.txtBinderEntire.Text)
+                Assert.StartsWith(vbCrLf & "2 Bz   Z-Score: 3.69" & vbCrLf, screen.txtQuataliaEntire.Text)
+
+                ' A blank line is a member of intensity 0, and a size past the lines loaded takes those lines alone.
+                ClickAnswering(AddressOf screen.butLoad.PerformClick, TempFile("SS-Bz-PP 5000" & vbLf & vbLf & "Bz-PP-SS 200"))
+                screen.txtLigLibSize.Text = "3"
+                screen.butFindTrends.PerformClick()
+                Dim results = ResultBoxes(screen).Select(Function(box) box.Text).ToList()
+                Assert.NotEqual("", screen.txtQuatalia.Text)
+                screen.txtLigLibSize.Text = "30"
+                screen.butFindTrends.PerformClick()
+                Assert.Equal(results, ResultBoxes(screen).Select(Function(box) box.Text))
 
                 screen.txtLigLibSize.Text = "many"
                 screen.butFindTrends.PerformClick()

@@ -178,6 +178,11 @@ Public Class MainTests
                                 "Pairing Trends" & vbCrLf & main.txtTrendsPair.Text, "Pairing Trends, With R/Y Consideration",
                                 main.txtSumZScore.Text, "One Base Trends" & vbCrLf & "ANNNN   Z-Score: ", "NNNAN   Z-Score: 0" & vbCrLf}
                 AssertInOrder(text, sections)
+
+                ' A cancelled save writes nothing, not even the default "Trends".
+                IO.File.Delete("Trends")
+                ClickAnswering(AddressOf main.butSaveFile.PerformClick, Nothing)
+                Assert.False(IO.File.Exists("Trends"))
             End Sub)
     End Sub
 

@@ -5,7 +5,8 @@ Public Class StartTests
         Dim sourceCopy = Application.StartupPath & "\PCSPSourceCode.txt"
         RunOnUiThread(
             Sub()
-                IO.File.Delete(sourceCopy)
+                ' A copy from an earlier start is replaced, not added to.
+                IO.File.WriteAllText(sourceCopy, "earlier copy")
                 Dim failure As Exception = Nothing
                 Dim timer As New Timer With {.Interval = 200}
                 AddHandler timer.Tick,
