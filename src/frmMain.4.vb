@@ -374,7 +374,7 @@ Partial Public Class frmMain
             For lngx = 0 To 9
                 strList = ""
                 For lngPosition = 0 To strListed(lngx).Count - 1
-                    strList = strList & vbCrLf & strListed(lngx)(lngPosition) & "   Z-Score: " & Left(dblListed(lngx)(lngPosition), 4) & vbCrLf
+                    strList = strList & vbCrLf & strListed(lngx)(lngPosition) & "   Z-Score: " & Strings.Left(dblListed(lngx)(lngPosition), 4) & vbCrLf
                 Next lngPosition
                 txtKind(lngx).Text = strList
                 strZScoreAll = strZScoreAll & vbCrLf & strHeading(lngx) & vbCrLf & strExamined(lngx).ToString()
@@ -403,7 +403,7 @@ Partial Public Class frmMain
 
         For lngx = lngPosition To lngSequenceLength
             For Each strBase As String In {"A", "U", "C", "G"}
-                strNewTrend = Left(strTrend, lngx - 1) & strBase & Mid(strTrend, lngx + 1, lngSequenceLength)
+                strNewTrend = Strings.Left(strTrend, lngx - 1) & strBase & Mid(strTrend, lngx + 1, lngSequenceLength)
                 lstNewShown = New List(Of Long)
                 For Each lngSeq As Long In lstShown
                     If Mid(strsequences(lngSeq), lngx, 1) = strBase Then lstNewShown.Add(lngSeq)
