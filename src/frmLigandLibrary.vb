@@ -32,8 +32,8 @@ Public Class frmLigandLibrary
             Dim counter As Long = 0
 
             'Get file and open stream
-            Dim strFilename As Stream = dlgFiles.OpenFile()
-            FileReader = New StreamReader(strFilename)
+            Dim strmFile As Stream = dlgFiles.OpenFile()
+            FileReader = New StreamReader(strmFile)
 
             'While there are lines to read
             While Not FileReader.EndOfStream

@@ -7,7 +7,7 @@ Partial Public Class frmMain
     ''' Resets the builder, trend boxes and stored sequences to their start state. It is wired to
     ''' the Clear menu item.
     ''' </summary>
-    Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearToolStripMenuItem.Click
+    Private Sub ClearToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearToolStripMenuItem.Click
         Dim lngx As Long
 
         strZScoreAll = ""
