@@ -93,7 +93,6 @@ Public Class frmLigandLibrary
         Dim lngTemp6 As Long
         Dim lngTemp7 As Long
         Dim lngTemp8 As Long
-        Dim strTemp As String
         Dim strTemp2 As String
         Dim strTemp3 As String
         Dim strTemp4 As String
@@ -157,7 +156,6 @@ Public Class frmLigandLibrary
             ' Rows are taken from strFileRead up to the size typed in txtLigLibSize, but never past
             ' the lines loaded, so lines kept from an earlier, longer file are not analysed.
             For lngTemp3 = 0 To intLibSize - 1
-                strTemp = Trim(strFileRead(lngTemp3))
                 intLengthOfLine = Len(strFileRead(lngTemp3))
                 ' The sequence is the first intNumOfBBs*3-1 characters: two per block plus one
                 ' separator between blocks, so 3 blocks take 8 characters, as in "SS-Bz-PP".
@@ -409,7 +407,7 @@ Public Class frmLigandLibrary
                      - intBBsPerPos(dblTemp, dblTemp2)))) ^ 0.5)
 
                     'create arrays to rank trends
-                    For lngTemp5 = 1 To CDbl(z)
+                    For lngTemp5 = 1 To z
                         ' The ranked list is kept in descending order from index 1. The new score
                         ' goes into the first slot it exceeds, and the entries below it move down
                         ' one. Unused slots hold 0, so scores of 0 or below never enter. seenBB
@@ -419,7 +417,7 @@ Public Class frmLigandLibrary
                                 ' Shifting from z downward copies each entry before it is
                                 ' overwritten. Slot 0 is never written and stays 0, so it only
                                 ' feeds a zero into slot 1.
-                                For lngTemp6 = CDbl(z) To lngTemp5 Step -1
+                                For lngTemp6 = z To lngTemp5 Step -1
                                     dblSigArray3(lngTemp6) = dblSigArray3(lngTemp6 - 1)
                                     intPosSigArray(lngTemp6) = intPosSigArray(lngTemp6 _
                                      - 1)
@@ -432,11 +430,11 @@ Public Class frmLigandLibrary
                             End If
                         End If
                     Next lngTemp5
-                    For lngTemp5 = 1 To CDbl(z)
+                    For lngTemp5 = 1 To z
                         If bSeenBB = False Then
                             If dblSigArray4(z) > dblSigBinderArray3(lngTemp5) _
                              Then
-                                For lngTemp6 = CDbl(z) To lngTemp5 Step -1
+                                For lngTemp6 = z To lngTemp5 Step -1
                                     dblSigBinderArray3(lngTemp6) = _
                                      dblSigBinderArray3(lngTemp6 - 1)
                                     intPosSigBinderArray(lngTemp6) = _
@@ -484,10 +482,10 @@ Public Class frmLigandLibrary
                      - arryBBsPerPosPerLib(dblTemp, dblTemp2)))) ^ 0.5)
 
                     'create arrays to rank trends
-                    For lngTemp5 = 1 To CDbl(z)
+                    For lngTemp5 = 1 To z
                         If seenEntire = False Then
                             If dblSigBinderBBArray(z) > dblSigBBArray3(lngTemp5) Then
-                                For lngTemp6 = CDbl(z) To lngTemp5 Step -1
+                                For lngTemp6 = z To lngTemp5 Step -1
                                     dblSigBBArray3(lngTemp6) = dblSigBBArray3(lngTemp6 - 1)
                                     intPosSigBBArray(lngTemp6) = intPosSigBBArray(lngTemp6 - 1)
                                     intBBSigBBArray(lngTemp6) = intBBSigBBArray(lngTemp6 - 1)
@@ -501,10 +499,10 @@ Public Class frmLigandLibrary
                             End If
                         End If
                     Next lngTemp5
-                    For lngTemp5 = 1 To CDbl(z)
+                    For lngTemp5 = 1 To z
                         If bSeenEntire = False Then
                             If dblSigBBArray4(z) > dblSigBinderBBArray3(lngTemp5) Then
-                                For lngTemp6 = CDbl(z) To lngTemp5 Step -1
+                                For lngTemp6 = z To lngTemp5 Step -1
                                     dblSigBinderBBArray3(lngTemp6) = _
                                      dblSigBinderBBArray3(lngTemp6 - 1)
                                     intPosSigBinderBBArray(lngTemp6) = _

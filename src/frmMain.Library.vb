@@ -80,7 +80,7 @@ Partial Public Class frmMain
                      & txtTrendsSep.Text & vbCrLf & "By Separation with R/Y Consideration" & vbCrLf & txtTrendsRY.Text & _
                      vbCrLf & "By Separation, Forward or Reverse" & vbCrLf & txtTrendsRev.Text & vbCrLf & " By Separation, Forward or Reverse, With R/Y Consideration" & vbCrLf & txtTrendsRevRY.Text & vbCrLf & "Pairing Trends" & vbCrLf & _
                      txtTrendsPair.Text & vbCrLf & "Pairing Trends, With R/Y Consideration" & vbCrLf & txtTrendsPairRY.Text)
-        Writer.Write((vbCrLf) & (txtSumZScore.Text) & vbCrLf)
+        Writer.Write(vbCrLf & txtSumZScore.Text & vbCrLf)
         Writer.Write(strZScoreAll)
         Writer.Close()
     End Sub
@@ -132,13 +132,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub butManual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butManual.Click
-        Dim lngsize3endtemp, lngsize5endtemp As Long
-
         If blnRandomLoop = True Then 'if have to calculate stem length mathmatically 
             If IsNumeric(txtloop3endsize.Text) And IsNumeric(txtLoop5endsize.Text) Then
-                lngsize3endtemp = CLng(txtloop3endsize.Text)
-                lngsize5endtemp = CLng(txtLoop5endsize.Text)
-                lngSequenceLength = lngsize3endtemp + lngsize5endtemp
+                lngSequenceLength = CLng(txtloop3endsize.Text) + CLng(txtLoop5endsize.Text)
             End If
         ElseIf blnRandomLoop = False Then
             If IsNumeric(txthairpinsize.Text) Then
@@ -150,8 +146,8 @@ Partial Public Class frmMain
 
         If IsNumeric(txtmannumber.Text) = True Then
             lngNumberOfSequences = CLng(txtmannumber.Text)
-            Dim m, lngFirstNewStored, lngLastNewStored, lngArraylocation, lngSeqsLength, lngLen As Long
-            Dim strCurrentOption, strNewSequences As String
+            Dim m, lngFirstNewStored, lngLastNewStored, lngArraylocation, lngSeqsLength As Long
+            Dim strCurrentOption As String
 
             ' m is a 1-based cursor shared by all sequences, so they are read back to back with no
             ' separator. With length 4, "AUCGGGAA" gives "AUCG" then "GGAA".
@@ -164,10 +160,7 @@ Partial Public Class frmMain
             If optHairpin.Checked = True And IsNumeric(txthairpinsize.Text) = True Then
                 lngSeqsLength = CLng(txthairpinsize.Text)
             ElseIf optLoop.Checked = True And IsNumeric(txtloop3endsize.Text) = True And IsNumeric(txtLoop5endsize.Text) Then
-                lngLen = CLng(txtLoop5endsize.Text)
-                Dim lngLen1 As Long
-                lngLen1 = CLng(txtloop3endsize.Text)
-                lngSeqsLength = lngLen + lngLen1
+                lngSeqsLength = CLng(txtLoop5endsize.Text) + CLng(txtloop3endsize.Text)
             End If
             If lngSeqsLength > 0 Then
                 ' An empty slot 0 means the library is empty, so new sequences start at index 0.
@@ -213,7 +206,7 @@ Partial Public Class frmMain
                     Else
                         lngSelectedSequences = lngSelectedSequences + lngNumberOfSequences
                     End If
-                    txtFileName.Text = (lngSelectedSequences) & " Sequences were loaded."
+                    txtFileName.Text = lngSelectedSequences & " Sequences were loaded."
                 End If
             End If
         End If
@@ -288,7 +281,7 @@ Partial Public Class frmMain
             If strWarnings <> "" Then
                 MsgBox("Please check these sequences, which yielded warnings:" & strWarnings)
             End If
-            txtFileName.Text = (lngSelectedSequences) & " Sequences were loaded."
+            txtFileName.Text = lngSelectedSequences & " Sequences were loaded."
         End If
     End Sub
 
